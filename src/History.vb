@@ -9,8 +9,8 @@ Public Class History
             Dim myWriter As StreamWriter = New StreamWriter(myCoolFile)
             For Each item As ListViewItem In ListView1.Items
                 ' Fields are joined with "=", the same separator History_Load splits on, so one
-                ' item gives one line.
-                myWriter.WriteLine(item.Text & "=" & item.SubItems(1).Text & "=" & item.SubItems(2).Text)
+                ' item gives one line; Escape keeps a field's own "=" from being taken for it.
+                myWriter.WriteLine(Escape(item.Text) & "=" & Escape(item.SubItems(1).Text) & "=" & Escape(item.SubItems(2).Text))
             Next
             myWriter.Close()
         Catch ex As Exception
@@ -23,9 +23,9 @@ Public Class History
             For Each itm As String In Arr
                 ' A line with fewer than two "=" makes dataitems(1) or (2) throw.
                 Dim dataitems = itm.Split("="c)
-                Dim myitm As New ListViewItem(dataitems(0))
-                myitm.SubItems.Add(dataitems(1))
-                myitm.SubItems.Add(dataitems(2))
+                Dim myitm As New ListViewItem(Unescape(dataitems(0)))
+                myitm.SubItems.Add(Unescape(dataitems(1)))
+                myitm.SubItems.Add(Unescape(dataitems(2)))
                 ListView1.Items.Add(myitm)
 
             Next
@@ -47,6 +47,15 @@ Public Class History
         End With
 
     End Sub
+
+    ' "%" and "=" in a field are written as "%25" and "%3D".
+    Private Shared Function Escape(text As String) As String
+        Return text.Replace("%", "%25").Replace("=", "%3D")
+    End Function
+
+    Private Shared Function Unescape(text As String) As String
+        Return text.Replace("%3D", "=").Replace("%25", "%")
+    End Function
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' The file is emptied only when the form closes.

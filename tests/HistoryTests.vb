@@ -79,6 +79,13 @@ Public Class HistoryTests
         End Using
 
         form = Open()
+        List(form).Items.Add(New ListViewItem({"a=b", "613d62", "2026-01-03"}))
+        form.Close()
+        Using reopened = Open()
+            Assert.Equal({"a=b", "613d62", "2026-01-03"}, List(reopened).Items(2).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
+        End Using
+
+        form = Open()
         CType(form.Controls("Button1"), Button).PerformClick()
         form.Close()
         Assert.Empty(File.ReadAllLines(historyFile))
