@@ -35,7 +35,7 @@ Public Class History
         End If
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub History_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
         With ListView1
             ' At 726 wide this gives 182, 363 and 182.
